@@ -26,7 +26,7 @@ Public Class Form1
         lblMonthlyCost.Text = Math.Round(otherMonthlyCosts, 2).ToString()
         lblWeeklyCost.Text = Math.Round(weeklyCostofBills, 2).ToString()
         lblfoodcostMonthly.Text = Math.Round(monthlyFood, 2).ToString()
-        lblWeeklyCostOfFood.Text = Math.Round(weeklyFood).ToString()
+        lblWeeklyCostOfFood.Text = Math.Round(weeklyFood, 2).ToString()
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load

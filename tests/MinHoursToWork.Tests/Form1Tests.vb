@@ -29,6 +29,9 @@ Public Class Form1Tests
             Assert.Equal("304.17", form.Controls("lblfoodcostMonthly").Text)
             Assert.Equal("70", form.Controls("lblWeeklyCostOfFood").Text)
         End Using
+        Using form = Calculate("10", "", "", "1.5", "")
+            Assert.Equal("10.5", form.Controls("lblWeeklyCostOfFood").Text)
+        End Using
     End Sub
 
     <Fact>
